@@ -1,0 +1,2 @@
+Public Class truyen
+End Class
