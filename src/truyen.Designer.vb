@@ -26,6 +26,7 @@ Partial Class truyen
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.ten = New System.Windows.Forms.TextBox()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'matkhau
@@ -65,11 +66,22 @@ Partial Class truyen
         Me.ten.Size = New System.Drawing.Size(205, 23)
         Me.ten.TabIndex = 18
         '
+        'Button1
+        '
+        Me.Button1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.Location = New System.Drawing.Point(32, 150)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(94, 34)
+        Me.Button1.TabIndex = 22
+        Me.Button1.Text = "Hệ thống"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'truyen
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(435, 198)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.matkhau)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -84,4 +96,5 @@ Partial Class truyen
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents ten As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class
