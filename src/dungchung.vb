@@ -13,10 +13,11 @@ Module dungchung
         ReDim Tendonvi(dong.Length)
         ReDim Matkhau(dong.Length)
         For Each s As String In dong
-            If InStr(s, ",") > 0 Then
+            Dim tach() As String = Split(s, ",", 2)
+            If tach.Length = 2 Then
                 sodv = sodv + 1
-                Tendonvi(sodv) = Trim(Split(s, ",", 2)(0))
-                Matkhau(sodv) = Trim(Split(s, ",", 2)(1))
+                Tendonvi(sodv) = Trim(tach(0))
+                Matkhau(sodv) = Trim(tach(1))
             End If
         Next
     End Sub
