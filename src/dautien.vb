@@ -4,7 +4,7 @@ Public Class dautien
         For i = 1 To sodv
             listtinh.Items.Add((Tendonvi(i)))
         Next
-        listtinh.SelectedIndex = 0
+        If listtinh.Items.Count > 0 Then listtinh.SelectedIndex = 0
 
     End Sub
 

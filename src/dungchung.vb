@@ -8,7 +8,8 @@ Module dungchung
 
     'Moi dong: ten don vi,mat khau
     Public Sub Docdstinh(ByVal tenfile As String)
-        Dim dong() As String = IO.File.ReadAllLines(tenfile)
+        Dim dong() As String = {}
+        If IO.File.Exists(tenfile) Then dong = IO.File.ReadAllLines(tenfile)
         sodv = 0
         ReDim Tendonvi(dong.Length)
         ReDim Matkhau(dong.Length)
