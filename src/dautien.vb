@@ -13,7 +13,7 @@ Public Class dautien
         Static sad As Integer = 1
         Dim noidung As String = ""
 
-        For i = 0 To sodv
+        For i = 1 To sodv
             If Trim(listtinh.Text) = Trim(Tendonvi(i)) And Trim(Matkhau(i)) = Trim(tmatkhau.Text) Then
                 kt = True
                 Exit For

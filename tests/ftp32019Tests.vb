@@ -60,7 +60,8 @@ Public Class ftp32019Tests
         Using Hopthoai(Sub(d)
                            lan += 1
                            If lan > 4 Then d.Close() : Return
-                           d.tmatkhau.Text = "sai"
+                           If lan = 1 Then d.listtinh.Text = ""
+                           d.tmatkhau.Text = If(lan = 1, "", "sai")
                            d.Button1.PerformClick()
                        End Sub)
             Chinh.Show()
