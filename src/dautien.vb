@@ -2,7 +2,7 @@ Public Class dautien
     Private Sub dautien_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Docdstinh(Application.StartupPath & "\dstinh.txt")
         For i = 1 To sodv
-            listtinh.Items.Add((Tendonvi(i)))
+            listtinh.Items.Add(Tendonvi(i))
         Next
         If listtinh.Items.Count > 0 Then listtinh.SelectedIndex = 0
 
