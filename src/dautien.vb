@@ -10,7 +10,7 @@ Public Class dautien
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim kt As Boolean = False
-        Static sad As Integer = 1
+        Static solan As Integer = 1
         Dim noidung As String = ""
 
         For i = 1 To sodv
@@ -32,11 +32,11 @@ Public Class dautien
 
         Else
             MsgBox("Mat khau sai - wrong password")
-            If sad > 3 Then
+            If solan > 3 Then
                 Me.Close()
             End If
         End If
-        sad = sad + 1
+        solan = solan + 1
     End Sub
 
 
